@@ -265,7 +265,7 @@ Partial Class Main_Form
         Me.Symbols_CheckBox = New System.Windows.Forms.CheckBox
         Me.OverPlot_CheckBox = New System.Windows.Forms.CheckBox
         Me.Plot_Button = New System.Windows.Forms.Button
-        Me.EvroLin1 = New ZedGraph.ZedGraphControl
+        Me.Aj_ZG1 = New ZedGraph.ZedGraphControl
         Me.Plot_ModeBindingNavigator = New System.Windows.Forms.BindingNavigator(Me.components)
         Me.ToolStripButton8 = New System.Windows.Forms.ToolStripButton
         Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel
@@ -2048,7 +2048,7 @@ Partial Class Main_Form
         Me.Plot_TabPage.Controls.Add(Me.Symbols_CheckBox)
         Me.Plot_TabPage.Controls.Add(Me.OverPlot_CheckBox)
         Me.Plot_TabPage.Controls.Add(Me.Plot_Button)
-        Me.Plot_TabPage.Controls.Add(Me.EvroLin1)
+        Me.Plot_TabPage.Controls.Add(Me.Aj_ZG1)
         Me.Plot_TabPage.Controls.Add(Me.Plot_ModeBindingNavigator)
         Me.Plot_TabPage.Location = New System.Drawing.Point(4, 28)
         Me.Plot_TabPage.Name = "Plot_TabPage"
@@ -2295,19 +2295,19 @@ Partial Class Main_Form
         Me.Plot_Button.TabIndex = 42
         Me.Plot_Button.Text = "Plot"
         Me.Plot_Button.UseVisualStyleBackColor = True
-        'EvroLin1
-        Me.EvroLin1.Location = New System.Drawing.Point(0, 146)
-        Me.EvroLin1.Margin = New System.Windows.Forms.Padding(4)
-        Me.EvroLin1.Name = "EvroLin1"
-        Me.EvroLin1.ScrollGrace = 0
-        Me.EvroLin1.ScrollMaxX = 0
-        Me.EvroLin1.ScrollMaxY = 0
-        Me.EvroLin1.ScrollMaxY2 = 0
-        Me.EvroLin1.ScrollMinX = 0
-        Me.EvroLin1.ScrollMinY = 0
-        Me.EvroLin1.ScrollMinY2 = 0
-        Me.EvroLin1.Size = New System.Drawing.Size(568, 351)
-        Me.EvroLin1.TabIndex = 6
+        'Aj_ZG1
+        Me.Aj_ZG1.Location = New System.Drawing.Point(0, 146)
+        Me.Aj_ZG1.Margin = New System.Windows.Forms.Padding(4)
+        Me.Aj_ZG1.Name = "Aj_ZG1"
+        Me.Aj_ZG1.ScrollGrace = 0
+        Me.Aj_ZG1.ScrollMaxX = 0
+        Me.Aj_ZG1.ScrollMaxY = 0
+        Me.Aj_ZG1.ScrollMaxY2 = 0
+        Me.Aj_ZG1.ScrollMinX = 0
+        Me.Aj_ZG1.ScrollMinY = 0
+        Me.Aj_ZG1.ScrollMinY2 = 0
+        Me.Aj_ZG1.Size = New System.Drawing.Size(568, 351)
+        Me.Aj_ZG1.TabIndex = 6
         'Plot_ModeBindingNavigator
         Me.Plot_ModeBindingNavigator.AddNewItem = Me.ToolStripButton8
         Me.Plot_ModeBindingNavigator.BindingSource = Me.Test_DataBindingSource

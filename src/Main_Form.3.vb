@@ -311,7 +311,7 @@ Partial Public Class Main_Form
 
 
     End Sub
-    Private Sub Burst_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Burst_Save.Click
+    Private Sub Burst_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Burst_Save.Click, Capture_Save.Click
         ' Validate and EndEdit commit any pending grid edit before Update writes the table, so the
         ' last typed cell is saved.
         Me.Validate()
@@ -670,5 +670,61 @@ Partial Public Class Main_Form
         CheckCalibData()
         get_calib_data()
 
+    End Sub
+    ''' <summary>
+    ''' Walks Ain1 to Ain6 of the Offset row (row 0) and the Gain row (row 1). An empty or
+    ''' non-numeric cell is set to its neutral value, which is the row number: 0 for an offset, 1
+    ''' for a gain.
+    ''' </summary>
+    Private Sub CheckCalibData()
+        For CalRow = 0 To 1
+            myCalibRow = QuaveTorDataSet.Calib_Table(CalRow)
+            For CalCol = 2 To 7
+                myCalibCol = QuaveTorDataSet.Calib_Table.Columns(CalCol)
+                If IsNumeric(myCalibRow(myCalibCol)) = False Then
+                    MessageBox.Show("Not A Valid Number - Setting " & CalRow)
+                    myCalibRow(myCalibCol) = CalRow
+                End If
+            Next
+        Next
+    End Sub
+    Private Sub get_calib_data()
+        myCalibRow = QuaveTorDataSet.Calib_Table(0)
+        os1 = myCalibRow("Ain1")
+        os2 = myCalibRow("Ain2")
+        os3 = myCalibRow("Ain3")
+        os4 = myCalibRow("Ain4")
+        os5 = myCalibRow("Ain5")
+        os6 = myCalibRow("Ain6")
+        myCalibRow = QuaveTorDataSet.Calib_Table(1)
+        g1 = myCalibRow("Ain1")
+        g2 = myCalibRow("Ain2")
+        g3 = myCalibRow("Ain3")
+        g4 = myCalibRow("Ain4")
+        g5 = myCalibRow("Ain5")
+        g6 = myCalibRow("Ain6")
+    End Sub
+    Private Sub SaveCalibData_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveCalibData.Click
+        Me.Validate()
+        Me.Calib_TableBindingSource.EndEdit()
+        Me.Calib_TableTableAdapter.Update(Me.QuaveTorDataSet.Calib_Table)
+    End Sub
+    ''' <summary>
+    ''' Writes rows ID_Start to ID_End of Test_Data under the myHeader names to Input_Text.xlsx in
+    ''' the user's Documents folder.
+    ''' </summary>
+    Private Sub ExportAjDataToExcel()
+        Dim sheet As New List(Of Dictionary(Of String, Object))
+        For rowNo = ID_Start - 1 To ID_End - 1
+            myRow = NORLALIXDataSet.Test_Data(rowNo)
+            Dim line As New Dictionary(Of String, Object)
+            For colNo = 0 To 11
+                line(myHeader(colNo)) = myRow(colNo)
+            Next
+            sheet.Add(line)
+        Next
+        Dim path As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), Input_Text & ".xlsx")
+        MiniExcelLibs.MiniExcel.SaveAs(path, sheet, overwriteFile:=True)
+        MessageBox.Show("Data Exported To " & path)
     End Sub
 End Class

@@ -20,9 +20,9 @@ Partial Public Class Main_Form
         End If
 
         ' Maps -10..+10 V onto 0..1024 counts, with 0 V at 512. For example, -2.5 V gives -128 +
-        ' 512 = 384 (&H180). Assigning to Int16 rounds a fractional result, and text beyond the
-        ' Int16 range throws before the clamp runs.
-        voutdata = (vindata * 512) / 10 + 512
+        ' 512 = 384 (&H180). Assigning to Int16 rounds a fractional result; clamping to -1..1025
+        ' first keeps a value far beyond range within Int16 so the checks below still catch it.
+        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512) / 10 + 512))
         ' 1024 is +10 V and 0 is -10 V. When clamping, the box text is rewritten so the screen
         ' shows the value actually sent.
         If voutdata > 1024 Then
@@ -61,7 +61,7 @@ Partial Public Class Main_Form
             vindata = 0
         End If
 
-        voutdata = (vindata * 512) / 10 + 512
+        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512) / 10 + 512))
         If voutdata > 1024 Then
             voutdata = 1024
             MessageBox.Show("Out of Limit - Setting 10")
@@ -92,7 +92,7 @@ Partial Public Class Main_Form
             vindata = 0
         End If
 
-        voutdata = (vindata * 512) / 10 + 512
+        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512) / 10 + 512))
         If voutdata > 1024 Then
             voutdata = 1024
             MessageBox.Show("Out of Limit - Setting 10")
@@ -387,7 +387,7 @@ Partial Public Class Main_Form
 
                         ' Same scaling as Set_All: column 1 is the AO1 voltage, and -10..+10 V
                         ' maps to 0..1024.
-                        voutdata = (vindata * 512) / 10 + 512
+                        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512) / 10 + 512))
                         If voutdata > 1024 Then
                             voutdata = 1024
                             MessageBox.Show("Out of Limit - Setting 10")
@@ -426,7 +426,7 @@ Partial Public Class Main_Form
                             myRow(2) = 0
                         End If
 
-                        voutdata = (vindata * 512) / 10 + 512
+                        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512) / 10 + 512))
                         If voutdata > 1024 Then
                             voutdata = 1024
                             MessageBox.Show("Out of Limit - Setting 10")
@@ -462,7 +462,7 @@ Partial Public Class Main_Form
                             vindata = 0
                         End If
 
-                        voutdata = (vindata * 512) / 10 + 512
+                        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512) / 10 + 512))
                         If voutdata > 1024 Then
                             voutdata = 1024
                             MessageBox.Show("Out of Limit - Setting 10")

@@ -180,13 +180,13 @@ Partial Public Class Main_Form
             numericCheck = IsNumeric(vindata)   'errors here when cell value not valid
             If (numericCheck = False) Then
                 MessageBox.Show("Not A Valid Number - Setting 0")
-                myRow(1) = 0
+                myRow(colNo) = 0
                 vindata = 0
             End If
 
             ' Maps -10 to 10 V onto 0 to 1024: -10 gives 0, 0 gives 512, 10 gives 1024; values
             ' outside are clamped and the clamped volts written back to the cell.
-            voutdata = ((vindata * 512 / 10) + 512)
+            voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512 / 10) + 512))
 
             If (voutdata > 1024) Then
                 voutdata = 1024
@@ -243,7 +243,13 @@ Partial Public Class Main_Form
         If (ID_End - ID_Start >= 99) Then
             ID_End = ID_Start + 99
         End If
-
+        Read_Sample_Memory()
+    End Sub
+    ''' <summary>
+    ''' Reads the board's sample memory into Ain1 and Ain2 of rows ID_Start to ID_End; Burst and
+    ''' Capture Read Data both use it.
+    ''' </summary>
+    Private Sub Read_Sample_Memory()
         ' Always asks for 140 words per channel whatever the ID range, so the reply is 560 bytes:
         ' 280 words, 140 for each of two channels.
         data_words = 140   '(ID_End - ID_Start) + 1, but get all words.
@@ -317,6 +323,70 @@ Partial Public Class Main_Form
         Me.Validate()
         Me.Test_DataBindingSource.EndEdit()
         Me.Test_DataTableAdapter.Update(Me.NORLALIXDataSet.Test_Data)
+    End Sub
+    '===================================================================================
+    '=======================Mode Capture==========================================
+    '==================================================================================
+    ''' <summary>
+    ''' Sends "AB" with the mode (0 Free, 1 Continuous, 2 Sliding), the index of the chosen rate and
+    ''' the edge (1 for L to H), then the trigger level as a high and low byte of the same 0..1024
+    ''' count the outputs use.
+    ''' </summary>
+    Private Sub Run_Capture_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Run_Capture_Button.Click
+        mode = 0
+        mult1 = Continuous_Mode_ComboBox.SelectedIndex
+        If Continuous_RadioButton.Checked Then
+            mode = 1
+        ElseIf Sliding_RadioButton.Checked Then
+            mode = 2
+            mult1 = Sliding_Mode_ComboBox.SelectedIndex
+        End If
+        If LH_RadioButton.Checked Then
+            mult2 = 1
+        Else
+            mult2 = 0
+        End If
+
+        vindata = Trigger_Level_TextBox.Text
+        numericCheck = IsNumeric(vindata)
+        If numericCheck = False Then
+            MessageBox.Show("Not A Valid Number - Setting 0")
+            Trigger_Level_TextBox.Text = 0
+            vindata = 0
+        End If
+
+        voutdata = Math.Max(-1.0, Math.Min(1025.0, (vindata * 512 / 10) + 512))
+        If voutdata > 1024 Then
+            voutdata = 1024
+            MessageBox.Show("Out of Limit - Setting 10")
+            Trigger_Level_TextBox.Text = 10
+        ElseIf voutdata < 0 Then
+            voutdata = 0
+            MessageBox.Show("Out of Limit - Setting -10")
+            Trigger_Level_TextBox.Text = -10
+        End If
+
+        vout_msb = Fix(voutdata / 256)
+        vout_lsb = voutdata - (vout_msb * 256)
+        myHex10(2) = mode
+        myHex10(3) = mult1
+        myHex10(4) = mult2
+        myHexRest(0) = vout_msb
+        myHexRest(1) = vout_lsb
+
+        mPort.Write(myHex10, 0, 5)
+        mPort.Write(myHexRest, 0, 3)
+    End Sub
+    Private Sub Read_Capture_Data_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Read_Capture_Data_Button.Click
+        ID_Start = 1
+        ID_End = 100
+        Read_Sample_Memory()
+    End Sub
+    Private Sub Export_Capture_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Export_Capture_Button.Click
+        ID_Start = 1
+        ID_End = 100
+        Input_Text = "Capture"
+        ExportAjDataToExcel()
     End Sub
     Private Sub Export_Burst_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Export_Burst_Button.Click
 

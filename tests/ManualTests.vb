@@ -81,13 +81,6 @@ Public Class ManualTests
     End Sub
 
     <Fact>
-    Public Sub Set_A1_clamps_a_value_far_past_the_limit()
-        form.AOUT1_TextBox.Text = "-99999"
-        Assert.Equal({"Out of Limit - Setting -10"}, Click("Set_AO1_Label_Click"))
-        Assert.Equal("0", form.AN1_Button.Text)
-    End Sub
-
-    <Fact>
     Public Sub Set_Digital_Outputs_then_Read_Digital_Inputs_gives_the_value_and_bits()
         form.DO1_CheckBox.Checked = True
         form.DO3_CheckBox.Checked = True

@@ -9,6 +9,7 @@ Public Class MySqlTableAdapter
 
     Protected Sub New(ByVal tableName As String)
         adapter = New MySqlConnector.MySqlDataAdapter("SELECT * FROM " & tableName, My.Settings.NORLALIXConnectionString)
+        ' The builder attaches itself to the adapter and makes its INSERT, UPDATE and DELETE.
         Dim builder As New MySqlConnector.MySqlCommandBuilder(adapter)
     End Sub
 

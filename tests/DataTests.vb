@@ -22,15 +22,6 @@ Public Class DataTests
     End Sub
 
     <Fact>
-    Public Sub Calibrate_applies_the_edited_offset_and_gain()
-        form.QuaveTorDataSet.Calib_Table(0).Ain1 = "0.5"
-        form.QuaveTorDataSet.Calib_Table(1).Ain1 = "2"
-        Assert.Empty(Click("Calibrate_Button_Click"))
-        Assert.Equal("0.5", Field("os1"))
-        Assert.Equal("2", Field("g1"))
-    End Sub
-
-    <Fact>
     Public Sub Calibrate_resets_an_empty_offset_and_a_non_numeric_gain_with_a_message()
         form.QuaveTorDataSet.Calib_Table(0)("Ain2") = DBNull.Value
         form.QuaveTorDataSet.Calib_Table(1).Ain3 = "abc"

@@ -26,16 +26,17 @@ Public Class ManualTests
     End Sub
 
     <Fact>
-    Public Sub Set_Vout1_to_3_then_Read_AIN1_to_3_gives_the_volts_set()
+    Public Sub Set_Vout1_to_3_then_Read_AIN1_to_6_gives_the_volts_set()
         form.AOUT1_TextBox.Text = "5"
         form.AOUT2_TextBox.Text = "-2.5"
         form.AOUT3_TextBox.Text = "0"
-        For Each handler As String In {"Set_AO1_Label_Click", "Set_AO2_Label_Click", "Set_AO3_Label_Click", "Read_A1_Label_Click", "Read_A2_Label_Click", "Read_A3_Label_Click"}
+        For Each handler As String In {"Set_AO1_Label_Click", "Set_AO2_Label_Click", "Set_AO3_Label_Click", "Read_A1_Label_Click", "Read_A2_Label_Click", "Read_A3_Label_Click", "Read_A4_Label_Click", "Read_A5_Label_Click", "Read_A6_Label_Click"}
             Assert.Empty(Click(handler))
         Next
         Assert.Equal({"300", "180", "200"}, {form.AN1_Button.Text, form.AN2_Button.Text, form.AN3_Button.Text})
         Assert.Equal({"300", "180", "200"}, {form.A1HEX_TextBox.Text, form.A2HEX_TextBox.Text, form.A3HEX_TextBox.Text})
-        Assert.Equal({"5", "-2.5", "0"}, {form.AIN1_Button.Text, form.AIN2_Button.Text, form.AIN3_Button.Text})
+        Assert.Equal({"5", "-2.5", "0", "5", "-2.5", "0"},
+                     {form.AIN1_Button.Text, form.AIN2_Button.Text, form.AIN3_Button.Text, form.AIN4_Button.Text, form.AIN5_Button.Text, form.AIN6_Button.Text})
     End Sub
 
     <Fact>
@@ -47,18 +48,6 @@ Public Class ManualTests
         Assert.Empty(Click("Read_All_Label_Click"))
         Assert.Equal({"2.5", "-5", "7.5", "2.5", "-5", "7.5"},
                      {form.AIN1_Button.Text, form.AIN2_Button.Text, form.AIN3_Button.Text, form.AIN4_Button.Text, form.AIN5_Button.Text, form.AIN6_Button.Text})
-    End Sub
-
-    <Fact>
-    Public Sub Read_AIN4_to_6_read_the_wired_outputs()
-        form.AOUT1_TextBox.Text = "1.25"
-        form.AOUT2_TextBox.Text = "-1.25"
-        form.AOUT3_TextBox.Text = "10"
-        Click("Set_All_Label_Click")
-        Click("Read_A4_Label_Click")
-        Click("Read_A5_Label_Click")
-        Click("Read_A6_Label_Click")
-        Assert.Equal({"1.25", "-1.25", "10"}, {form.AIN4_Button.Text, form.AIN5_Button.Text, form.AIN6_Button.Text})
     End Sub
 
     <Fact>

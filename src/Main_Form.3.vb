@@ -463,7 +463,15 @@ Partial Public Class Main_Form
             ' Columns 13, 14 and 15 are differences, not stored values: Ain1-2 is column 5 minus
             ' 6, Ain3-4 is 7 minus 8, Ain5-6 is 9 minus 10, so their source columns are checked
             ' instead.
-            If (colNoX = 14) Then
+            If (colNoX = 13) Then
+                If myRow(5) Is System.DBNull.Value Then
+                    myRow(5) = 0
+                    Plot_Error = True
+                ElseIf myRow(6) Is System.DBNull.Value Then
+                    myRow(6) = 0
+                    Plot_Error = True
+                End If
+            ElseIf (colNoX = 14) Then
                 If myRow(7) Is System.DBNull.Value Then
                     myRow(7) = 0
                     Plot_Error = True
@@ -499,11 +507,35 @@ Partial Public Class Main_Form
                     myRow(8) = 0
                     Plot_Error = True
                 End If
+            ElseIf (colNoY = 15) Then
+                If (myRow(9) Is System.DBNull.Value) Then
+                    myRow(9) = 0
+                    Plot_Error = True
+                ElseIf myRow(10) Is System.DBNull.Value Then
+                    myRow(10) = 0
+                    Plot_Error = True
+                End If
             ElseIf (myRow(colNoY) Is System.DBNull.Value) Then
                 myRow(colNoY) = 0
                 Plot_Error = True
             End If
-            If (ColNoY2 = 15) Then
+            If (ColNoY2 = 13) Then
+                If myRow(5) Is System.DBNull.Value Then
+                    myRow(5) = 0
+                    Plot_Error = True
+                ElseIf myRow(6) Is System.DBNull.Value Then
+                    myRow(6) = 0
+                    Plot_Error = True
+                End If
+            ElseIf (ColNoY2 = 14) Then
+                If myRow(7) Is System.DBNull.Value Then
+                    myRow(7) = 0
+                    Plot_Error = True
+                ElseIf myRow(8) Is System.DBNull.Value Then
+                    myRow(8) = 0
+                    Plot_Error = True
+                End If
+            ElseIf (ColNoY2 = 15) Then
                 If myRow(9) Is System.DBNull.Value Then
                     myRow(9) = 0
                     Plot_Error = True
@@ -522,7 +554,9 @@ Partial Public Class Main_Form
             For rowNo = ID_Start - 1 To ID_End - 1
                 myRow = NORLALIXDataSet.Test_Data(rowNo)
                 myRow1 = NORLALIXDataSet.Test_Data(rowNo)
-                If (colNoX = 14) Then
+                If (colNoX = 13) Then
+                    x_dbl = (myRow(5) - myRow(6))
+                ElseIf (colNoX = 14) Then
                     x_dbl = (myRow(7) - myRow(8))
                 ElseIf (colNoX = 15) Then
                     x_dbl = (myRow(9) - myRow(10))
@@ -545,6 +579,9 @@ Partial Public Class Main_Form
                 ElseIf (colNoY = 13) Then
                     y_dbl = (myRow(5) - myRow(6))
                     myPaneList1.Add(x_dbl, y_dbl)
+                ElseIf (colNoY = 15) Then
+                    y_dbl = (myRow(9) - myRow(10))
+                    myPaneList1.Add(x_dbl, y_dbl)
                 Else
                     y_dbl = (myRow1(colNoY))
                     myPaneList1.Add(x_dbl, y_dbl)
@@ -558,6 +595,12 @@ Partial Public Class Main_Form
                     ElseIf (ColNoY2 = 11) Then
                         y2_dbl = (myRow(ColNoY2))
                         y2_dbl = y2_dbl / 2
+                        myPaneList2.Add(x_dbl, y2_dbl)       'Add point to the list
+                    ElseIf (ColNoY2 = 13) Then
+                        y2_dbl = (myRow(5) - myRow(6))
+                        myPaneList2.Add(x_dbl, y2_dbl)       'Add point to the list
+                    ElseIf (ColNoY2 = 14) Then
+                        y2_dbl = (myRow(7) - myRow(8))
                         myPaneList2.Add(x_dbl, y2_dbl)       'Add point to the list
                     ElseIf (ColNoY2 = 15) Then
                         y2_dbl = (myRow(9) - myRow(10))

@@ -66,6 +66,25 @@ Public Class ExportPlotTests
         Assert.Equal({New Double() {1, 4}, New Double() {2, 2.5}}, Points(1))
     End Sub
 
+    <Theory>
+    <InlineData("Ain3-4", -1, -2)>
+    <InlineData("Ain1-2", 4, 5)>
+    Public Sub Plot_takes_a_difference_column_on_X_Y1_and_Y2(ByVal y2 As String, ByVal first As Double, ByVal second As Double)
+        SetRows("Ain1", {5, 6})
+        SetRows("Ain2", {1, 1})
+        SetRows("Ain3", {2, 2})
+        SetRows("Ain4", {3, 4})
+        SetRows("Ain5", {9, 8})
+        SetRows("Ain6", {1, 2})
+        form.Plot_EndID_TextBox.Text = "2"
+        form.Data1_ComboBox.Text = "Ain1-2"
+        form.Data2_ComboBox.Text = "Ain5-6"
+        form.Data3_ComboBox.Text = y2
+        Assert.Empty(Click("Plot_Button_Click"))
+        Assert.Equal({New Double() {4, 8}, New Double() {5, 6}}, Points(0))
+        Assert.Equal({New Double() {4, first}, New Double() {5, second}}, Points(1))
+    End Sub
+
     <Fact>
     Public Sub Plot_with_an_empty_cell_in_range_sets_it_to_0_and_draws_nothing()
         SetRows("Ain1", {1, 2, 3})

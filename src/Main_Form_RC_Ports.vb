@@ -95,7 +95,13 @@ Partial Public Class Main_Form
         mPort.NewLine = vbCr
         If mPort.IsOpen = True Then
         Else
-            mPort.Open()
+            ' A port that another program holds, or that has gone, stays closed and the error shows
+            ' in the Test box.
+            Try
+                mPort.Open()
+            Catch ex As Exception When TypeOf ex Is UnauthorizedAccessException OrElse TypeOf ex Is IO.IOException
+                Test_TextBox.Text = "Error: " & ex.Message
+            End Try
 
         End If
 
@@ -117,6 +123,10 @@ Partial Public Class Main_Form
         dataOut(3) = 13
         dataOut(4) = 13
         myBuffer = mPort.ReadBufferSize
+        If mPort.IsOpen = False Then
+            Test_TextBox.Text = "Error: Serial Port Not Open."
+            Exit Sub
+        End If
 
         ' Clears stale input so the line read below is the reply to this write.
         mPort.DiscardInBuffer()

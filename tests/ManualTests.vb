@@ -23,6 +23,17 @@ Public Class ManualTests
         End Try
         Assert.Equal("Error: Serial Port Read Timed Out.", form.Test_TextBox.Text)
         Assert.False(CType(Field("mPort"), IO.Ports.SerialPort).IsOpen)
+        Click("Test_Button_Click")
+        Assert.Equal("Error: Serial Port Not Open.", form.Test_TextBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub Picking_a_port_that_is_gone_shows_the_error_and_leaves_the_port_closed()
+        form.Available_Ports_ListBox.Items.Clear()
+        form.Available_Ports_ListBox.Items.Add("/dev/ttyUSB9")
+        form.Available_Ports_ListBox.SelectedIndex = 0
+        Assert.StartsWith("Error: ", form.Test_TextBox.Text)
+        Assert.False(CType(Field("mPort"), IO.Ports.SerialPort).IsOpen)
     End Sub
 
     <Fact>

@@ -156,7 +156,7 @@ Partial Public Class Main_Form
         mPort.Write(myHex4, 0, 5)
         ' Gives the device 10 ms to answer before reading.
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 2)
+        Read_232(myHex3, 0, 2)
         ' The reply is a 16-bit count sent high byte first.
         read_temp = myHex3(0) * 256 + myHex3(1)
         A1HEX_TextBox.Text = Hex(read_temp)
@@ -172,7 +172,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex4, 5, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 2)
+        Read_232(myHex3, 0, 2)
         read_temp = myHex3(0) * 256 + myHex3(1)
         A2HEX_TextBox.Text = Hex(read_temp)
         read_temp1 = read_temp * 10 / 512 - 10
@@ -183,7 +183,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex4, 10, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 2)
+        Read_232(myHex3, 0, 2)
         read_temp = myHex3(0) * 256 + myHex3(1)
         A3HEX_TextBox.Text = Hex(read_temp)
         read_temp1 = read_temp * 10 / 512 - 10
@@ -194,7 +194,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex4, 15, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 12)
+        Read_232(myHex3, 0, 2)
         read_temp = myHex3(0) * 256 + myHex3(1)
         A4HEX_TextBox.Text = Hex(read_temp)
         read_temp1 = read_temp * 10 / 512 - 10
@@ -205,7 +205,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex4, 20, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 2)
+        Read_232(myHex3, 0, 2)
         read_temp = myHex3(0) * 256 + myHex3(1)
         A5HEX_TextBox.Text = Hex(read_temp)
         read_temp1 = read_temp * 10 / 512 - 10
@@ -216,7 +216,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex4, 25, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 2)
+        Read_232(myHex3, 0, 2)
         read_temp = myHex3(0) * 256 + myHex3(1)
         A6HEX_TextBox.Text = Hex(read_temp)
         read_temp1 = read_temp * 10 / 512 - 10
@@ -231,7 +231,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex4, 30, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex3, 0, 13)
+        Read_232(myHex3, 0, 12)
 
         read_temp = myHex3(0) * 256 + myHex3(1)
         A1HEX_TextBox.Text = Hex(read_temp)
@@ -279,7 +279,7 @@ Partial Public Class Main_Form
         mPort.DiscardInBuffer()
         mPort.Write(myHex5, 0, 5)
         System.Threading.Thread.Sleep(10)
-        mPort.Read(myHex6, 0, 2)
+        Read_232(myHex6, 0, 2)
         digin_temp = myHex6(0)
         DI_Read_Value_TextBox.Text = digin_temp
 

@@ -37,7 +37,7 @@ Partial Public Class Main_Form
             mPort.Write(myHexA2_, 0, 5)
             ' The 5 ms wait gives the instrument time to reply before the two-byte read.
             Threading.Thread.Sleep(5)
-            mPort.Read(vin_readdata, 0, 2)
+            Read_232(vin_readdata, 0, 2)
             ' Reply is high byte first; 2 and 128 give 640, which is 2.5 V before calibration.
             vin = vin_readdata(0) * 256 + vin_readdata(1)
             vin_flt = (vin * 10 / 512) - 10
@@ -51,7 +51,7 @@ Partial Public Class Main_Form
             mPort.DiscardInBuffer()
             mPort.Write(myHexA2_, 5, 5)
             Threading.Thread.Sleep(5)
-            mPort.Read(vin_readdata, 0, 2)
+            Read_232(vin_readdata, 0, 2)
             vin = vin_readdata(0) * 256 + vin_readdata(1)
             vin_flt = (vin * 10 / 512) - 10
             vin_flt = (vin_flt - os2) * g2
@@ -62,7 +62,7 @@ Partial Public Class Main_Form
             mPort.DiscardInBuffer()
             mPort.Write(myHexA2_, 10, 5)
             Threading.Thread.Sleep(5)
-            mPort.Read(vin_readdata, 0, 2)
+            Read_232(vin_readdata, 0, 2)
             vin = vin_readdata(0) * 256 + vin_readdata(1)
             vin_flt = (vin * 10 / 512) - 10
             vin_flt = (vin_flt - os3) * g3
@@ -73,7 +73,7 @@ Partial Public Class Main_Form
             mPort.DiscardInBuffer()
             mPort.Write(myHexA2_, 15, 5)
             Threading.Thread.Sleep(5)
-            mPort.Read(vin_readdata, 0, 2)
+            Read_232(vin_readdata, 0, 2)
             vin = vin_readdata(0) * 256 + vin_readdata(1)
             vin_flt = (vin * 10 / 512) - 10
             vin_flt = (vin_flt - os4) * g4
@@ -85,7 +85,7 @@ Partial Public Class Main_Form
             mPort.Write(myHexA2_, 20, 5)
 
             Threading.Thread.Sleep(5)
-            mPort.Read(vin_readdata, 0, 2)
+            Read_232(vin_readdata, 0, 2)
             vin = vin_readdata(0) * 256 + vin_readdata(1)
             vin_flt = (vin * 10 / 512) - 10
             vin_flt = (vin_flt - os5) * g5
@@ -96,7 +96,7 @@ Partial Public Class Main_Form
             mPort.DiscardInBuffer()
             mPort.Write(myHexA2_, 25, 5)
             Threading.Thread.Sleep(5)
-            mPort.Read(vin_readdata, 0, 2)
+            Read_232(vin_readdata, 0, 2)
             vin = vin_readdata(0) * 256 + vin_readdata(1)
             vin_flt = (vin * 10 / 512) - 10
             vin_flt = (vin_flt - os6) * g6
@@ -108,7 +108,7 @@ Partial Public Class Main_Form
             mPort.Write(myHexA3_, 0, 5)
             Threading.Thread.Sleep(5)
             ' Two bytes are read but only the first is stored.
-            mPort.Read(din_readdata, 0, 2)
+            Read_232(din_readdata, 0, 2)
             myRow(11) = din_readdata(0)
         End If
 
@@ -263,9 +263,9 @@ Partial Public Class Main_Form
         System.Threading.Thread.Sleep(30)
         ' The reply is read in two 280-byte halves with a 30 ms wait before each, giving the
         ' instrument time to send each half.
-        mPort.Read(myHexA8, 0, 280) 'Make sure bytes in buffer
+        Read_232(myHexA8, 0, 280) 'Make sure bytes in buffer
         System.Threading.Thread.Sleep(30)
-        mPort.Read(myHexA8, 280, 280)
+        Read_232(myHexA8, 280, 280)
         mPort.DiscardInBuffer()
 
         ' The request is sent a second time after the first reply was read and discarded; only
@@ -274,9 +274,9 @@ Partial Public Class Main_Form
         mPort.Write(myHexRest, 0, 3)
 
         System.Threading.Thread.Sleep(30)
-        mPort.Read(myHexA8, 0, 280) 'Make sure bytes in buffer
+        Read_232(myHexA8, 0, 280) 'Make sure bytes in buffer
         System.Threading.Thread.Sleep(30)
-        mPort.Read(myHexA8, 280, 280)
+        Read_232(myHexA8, 280, 280)
 
         'extract data from myHexA8(), combine byte pairs into words.
         Dim c_, i_ As Int16

@@ -143,6 +143,16 @@ Partial Public Class Main_Form
         End Try
 
     End Sub
+    ''' <summary>
+    ''' Reads count bytes into buffer from offset, waiting for the rest when only part of a reply
+    ''' has arrived, since SerialPort.Read returns what is already there.
+    ''' </summary>
+    Private Sub Read_232(ByVal buffer As Byte(), ByVal offset As Integer, ByVal count As Integer)
+        Dim got As Integer = 0
+        While got < count
+            got = got + mPort.Read(buffer, offset + got, count - got)
+        End While
+    End Sub
     Private Sub Close_Port_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Close_Port_Button.Click
         If mPort.IsOpen = True Then mPort.Close()
     End Sub

@@ -29,8 +29,13 @@ Module Board
         Return vout((channel - 1) Mod 3)
     End Function
 
+    'A reply's first byte goes out 20 ms before the rest, as a USB serial adapter may hand a reply on in
+    'pieces, so the program must read on until the whole reply is in.
     Sub Send(ByVal bytes() As Byte)
-        output.Write(bytes, 0, bytes.Length)
+        output.Write(bytes, 0, 1)
+        output.Flush()
+        Threading.Thread.Sleep(20)
+        output.Write(bytes, 1, bytes.Length - 1)
         output.Flush()
     End Sub
 

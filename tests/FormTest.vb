@@ -64,7 +64,12 @@ Public MustInherit Class FormTest
             Click("Get_Ports_Button_Click")
             form.Available_Ports_ListBox.SelectedIndex = form.Available_Ports_ListBox.Items.Cast(Of String)().ToList().IndexOf(Port)
             Threading.Thread.Sleep(300)
-            Click("Test_Button_Click")
+            Try
+                Click("Test_Button_Click")
+            Catch ex As TargetInvocationException When TypeOf ex.InnerException Is IO.IOException
+                'The link still led to the last stand-in's terminal, which was closing.
+                Continue For
+            End Try
             If form.Test_TextBox.Text = "AJ ATE Ready" Then Return
         Next
         Throw New TimeoutException("The board stand-in did not answer on " & Port)

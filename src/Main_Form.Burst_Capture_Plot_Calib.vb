@@ -198,9 +198,6 @@ Partial Public Class Main_Form
                 myRow(colNo) = -10
             End If
 
-            voutdata = CInt(voutdata)
-            voutdata1 = Hex(voutdata)   'to deal with negative 0x prepended
-
             ' Split into two bytes, high first: 640 gives 2 and 128, 1024 gives 4 and 0.
             vout_msb = Fix(voutdata / 256)
             vout_lsb = voutdata - vout_msb * 256
@@ -727,9 +724,7 @@ Partial Public Class Main_Form
     ''' leaves Output_Text as it was.
     ''' </summary>
     Private Sub Get_Col_No()
-        Dim vin As String = Input_Text
-
-        Select Case vin
+        Select Case Input_Text
             Case "ID"
                 Output_Text = "0"
             Case "Vout1"

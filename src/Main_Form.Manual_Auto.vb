@@ -34,7 +34,6 @@ Partial Public Class Main_Form
             MessageBox.Show("Out of Limit - Setting -10")
             AOUT1_TextBox.Text = -10
         End If
-        voutdata = voutdata
 
         ' The button shows the raw count in hex, for example 180 for -2.5 V.
         voutdata1 = Hex(voutdata)
@@ -71,7 +70,6 @@ Partial Public Class Main_Form
             MessageBox.Show("Out of Limit - Setting -10")
             AOUT2_TextBox.Text = -10
         End If
-        voutdata = voutdata
 
         voutdata1 = Hex(voutdata)
         AN2_Button.Text = voutdata1
@@ -102,7 +100,6 @@ Partial Public Class Main_Form
             MessageBox.Show("Out of Limit - Setting -10")
             AOUT3_TextBox.Text = -10
         End If
-        voutdata = voutdata
 
         voutdata1 = Hex(voutdata)
         AN3_Button.Text = voutdata1
@@ -397,9 +394,7 @@ Partial Public Class Main_Form
                             MessageBox.Show("Out of Limit - Setting -10")
                             myRow(1) = -10
                         End If
-                        voutdata = voutdata
 
-                        voutdata1 = Hex(voutdata)
                         vout_msb = Fix(voutdata / 256)
                         vout_lsb = voutdata - (vout_msb * 256)
                         myHex_AO(0) = vout_msb
@@ -436,9 +431,7 @@ Partial Public Class Main_Form
                             MessageBox.Show("Out of Limit - Setting -10")
                             myRow(2) = -10
                         End If
-                        voutdata = voutdata
 
-                        voutdata1 = Hex(voutdata)
                         vout_msb = Fix(voutdata / 256)
                         vout_lsb = voutdata - (vout_msb * 256)
                         myHex_AO(0) = vout_msb
@@ -472,9 +465,7 @@ Partial Public Class Main_Form
                             MessageBox.Show("Out of Limit - Setting -10")
                             myRow(3) = -10
                         End If
-                        voutdata = voutdata
 
-                        voutdata1 = Hex(voutdata)
                         vout_msb = Fix(voutdata / 256)
                         vout_lsb = voutdata - (vout_msb * 256)
                         myHex_AO(0) = vout_msb

@@ -115,7 +115,6 @@ Partial Public Class Main_Form
     Private Sub Test_232()
         Dim dataOut(4) As Byte
         Dim mNewLine As String
-        Dim ExcTimeOut As System.TimeoutException
 
         dataOut(0) = 65 'hex $41
         dataOut(1) = 74 ' hex $4A
@@ -137,7 +136,7 @@ Partial Public Class Main_Form
 
             If mNewLine Is Nothing Then Exit Sub
             Test_TextBox.Text = mNewLine
-        Catch ExcTimeOut
+        Catch ExcTimeOut As System.TimeoutException
             Test_TextBox.Text = "Error: Serial Port Read Timed Out."
             mPort.Close()
         End Try
